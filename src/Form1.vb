@@ -4,12 +4,12 @@ Public Class Form1
             ProgressBar1.Value = ProgressBar1.Value + 2
             Label2.Text = "Cargando: " & ProgressBar1.Value & " %"
         Else
-            ' Stop first so no later tick reopens Form2.
+            ' Stop first so no later tick reopens Form3.
             Timer1.Enabled = False
             ' Hide rather than close: this is the main form, and closing it would end the
             ' application.
             Me.Hide()
-            Form2.Show()
+            Form3.Show()
             MsgBox("***************NOTAS DE VERSIÓN**************" + Chr(13) + "Sólo se encuentran habilitados los Hosts B, C, H y G" + Chr(13) + "DESARROLLADO POR:" + Chr(13) + "Pérez Ruiz Juan Carlos -----> Diseño y Programación" + Chr(13) + "López Núñez Ana María-----> Programación")
         End If
     End Sub
