@@ -50,7 +50,7 @@ Public Class Form3Tests
                 Dim before As Drawing.Point()
                 Do
                     before = Packets(screen).Select(Function(packet) packet.Location).ToArray()
-                    onKeyDown.Invoke(screen.Button1, {New KeyEventArgs(Keys.D0 + Val(key))})
+                    onKeyDown.Invoke(screen.Button1, {New KeyEventArgs(CType(AscW(key), Keys))})
                 Loop Until before.SequenceEqual(Packets(screen).Select(Function(packet) packet.Location))
             Next
             Assert.Equal(lefts, Packets(screen).Select(Function(packet) packet.Left))
