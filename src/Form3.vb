@@ -8,16 +8,20 @@ Public Class Form3
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If TextBox1.Text = "" Then
             MsgBox("Introduzca el mensaje que desea enviar")
-            ' The destination prompt appears only when the message is also empty. With a message
-            ' present, the packets are shown even if TextBox2 is blank, and the key handler then
-            ' moves nothing.
+            ' With the message also empty, the destination prompt follows. With a message present,
+            ' a destination other than H, G, B or C gets the same prompt below and no packets.
             If TextBox2.Text = "" Then
                 MsgBox("Introduzca una letra de un destino válido")
             End If
+        ElseIf Not TextBox2.Text Like "[HGBC]" Then
+            MsgBox("Introduzca una letra de un destino válido")
         Else
-            ' The three packets start stacked at the same point (53, 119) over host A and are
-            ' hidden in the designer. Because they were added to Controls before the other
-            ' pictures, they draw on top of the network images.
+            ' Each message starts the three packets stacked at the same point (53, 119) over host
+            ' A, where the designer places them hidden. Because they were added to Controls before
+            ' the other pictures, they draw on top of the network images.
+            PictureBox32.Location = New System.Drawing.Point(53, 119)
+            PictureBox33.Location = New System.Drawing.Point(53, 119)
+            PictureBox34.Location = New System.Drawing.Point(53, 119)
             PictureBox32.Visible = True
             PictureBox33.Visible = True
             PictureBox34.Visible = True

@@ -14,11 +14,26 @@ Public Class Form3Tests
         Return {screen.PictureBox32, screen.PictureBox33, screen.PictureBox34}
     End Function
 
+    ' Presses each key of the route until the packets stop moving.
+    Private Shared Sub Press(screen As Form3, route As String)
+        Dim onKeyDown = GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance)
+        For Each key In route
+            Dim before As Drawing.Point()
+            Do
+                before = Packets(screen).Select(Function(packet) packet.Location).ToArray()
+                onKeyDown.Invoke(screen.Button1, {New KeyEventArgs(CType(AscW(key), Keys))})
+            Loop Until before.SequenceEqual(Packets(screen).Select(Function(packet) packet.Location))
+        Next
+    End Sub
+
     <Fact>
-    Public Sub SendShowsTheStackedPacketsAndTheInstructions()
-        Using screen = OpenScreen("Hola", "")
+    Public Sub SendShowsTheStackedPacketsAndTheInstructionsForEachMessage()
+        Using screen = OpenScreen("Hola", "H")
             Dim said = Answer(AddressOf screen.Button1.PerformClick)
             Assert.StartsWith("Para que los paquetes comienzen a moverse", Assert.Single(said))
+            Press(screen, "12345")
+            Answer(AddressOf screen.Button2.PerformClick)
+            Answer(AddressOf screen.Button1.PerformClick)
             For Each packet In Packets(screen)
                 Assert.True(packet.Visible)
                 Assert.Equal(New Drawing.Point(53, 119), packet.Location)
@@ -44,15 +59,8 @@ Public Class Form3Tests
     <InlineData("C", "1234", New Integer() {38, 38, 38}, New Integer() {396, 396, 390})>
     <InlineData("A", "12345", New Integer() {53, 53, 53}, New Integer() {119, 119, 119})>
     Public Sub EachKeyOfTheRouteCarriesThePacketsTowardTheHost(host As String, route As String, lefts As Integer(), tops As Integer())
-        Dim onKeyDown = GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance)
         Using screen = OpenScreen("Hola", host)
-            For Each key In route
-                Dim before As Drawing.Point()
-                Do
-                    before = Packets(screen).Select(Function(packet) packet.Location).ToArray()
-                    onKeyDown.Invoke(screen.Button1, {New KeyEventArgs(CType(AscW(key), Keys))})
-                Loop Until before.SequenceEqual(Packets(screen).Select(Function(packet) packet.Location))
-            Next
+            Press(screen, route)
             Assert.Equal(lefts, Packets(screen).Select(Function(packet) packet.Left))
             Assert.Equal(tops, Packets(screen).Select(Function(packet) packet.Top))
         End Using
