@@ -10,7 +10,7 @@ Public Class Form1
             ' application.
             Me.Hide()
             Form3.Show()
-            MsgBox("***************NOTAS DE VERSIÓN**************" + Chr(13) + "Sólo se encuentran habilitados los Hosts B, C, H y G" + Chr(13) + "DESARROLLADO POR:" + Chr(13) + "Pérez Ruiz Juan Carlos -----> Diseño y Programación" + Chr(13) + "López Núñez Ana María-----> Programación")
+            MsgBox("***************NOTAS DE VERSIÓN**************" + vbCr + "Sólo se encuentran habilitados los Hosts B, C, H y G" + vbCr + "DESARROLLADO POR:" + vbCr + "Pérez Ruiz Juan Carlos -----> Diseño y Programación" + vbCr + "López Núñez Ana María-----> Programación")
         End If
     End Sub
 End Class

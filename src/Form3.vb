@@ -25,8 +25,7 @@ Public Class Form3
             PictureBox32.Visible = True
             PictureBox33.Visible = True
             PictureBox34.Visible = True
-            ' Chr(13) is a carriage return and starts a new line in the message box.
-            MsgBox("Para que los paquetes comienzen a moverse Se utilizan las teclas de la siguiente manera: " & Chr(13) & "pulse repetidamente los botones para que los paquetes viajen através de los nodos hasta su destino!" & Chr(13) & "**********Cómo hacerlo***********" & Chr(13) & "La tecla 1 mueve los paquetes al primer nodo" & Chr(13) & "Cuando ya no se mueva continue con la tecla siguiente y así susecivamente hasta el destinatario" & Chr(13) & "Cuando los paquetes lleguen al destino de click en el botón de reordenar mensaje para recibirlo.")
+            MsgBox("Para que los paquetes comienzen a moverse Se utilizan las teclas de la siguiente manera: " & vbCr & "pulse repetidamente los botones para que los paquetes viajen através de los nodos hasta su destino!" & vbCr & "**********Cómo hacerlo***********" & vbCr & "La tecla 1 mueve los paquetes al primer nodo" & vbCr & "Cuando ya no se mueva continue con la tecla siguiente y así susecivamente hasta el destinatario" & vbCr & "Cuando los paquetes lleguen al destino de click en el botón de reordenar mensaje para recibirlo.")
         End If
     End Sub
 
@@ -397,7 +396,7 @@ Public Class Form3
         PictureBox32.Visible = False
         PictureBox33.Visible = False
         PictureBox34.Visible = False
-        MsgBox("El host " & TextBox2.Text & " recibió el siguiente mensaje: " & Chr(13) & TextBox1.Text)
+        MsgBox("El host " & TextBox2.Text & " recibió el siguiente mensaje: " & vbCr & TextBox1.Text)
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click

@@ -71,7 +71,7 @@ Public Class Form3Tests
         Using screen = OpenScreen("Hola", "H")
             Answer(AddressOf screen.Button1.PerformClick)
             Dim said = Answer(AddressOf screen.Button2.PerformClick)
-            Assert.Equal("El host H recibió el siguiente mensaje: " & Chr(13) & "Hola", Assert.Single(said))
+            Assert.Equal("El host H recibió el siguiente mensaje: " & vbCr & "Hola", Assert.Single(said))
             Assert.All(Packets(screen), Sub(packet) Assert.False(packet.Visible))
         End Using
     End Sub
